@@ -52,7 +52,7 @@ Public Class Mensaje
         var_conexion = New MySql.Data.MySqlClient.MySqlConnection
         Dim myConexionString As String
         Const PRODUCT As String = "CAJAREG"
-        myConexionString = "server=www.velnedex.example;uid=YOUR_USER;pwd=YOUR_PASSWORD;database=YOUR_DATABASE;"
+        myConexionString = My.Settings.ServidorConnectionString
         Dim existe As String = "-"
         var_conexion.ConnectionString = myConexionString
         Try

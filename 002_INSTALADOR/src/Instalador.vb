@@ -36,7 +36,7 @@ Public Class Instalador
                 ' only after a completed run.
                 If PROGRESO.Value = 100 Or progreso1.Value = 100 Then
                     If df.Checked = True Then
-                        accesodirecto("Fructus Caja Registradora", RUTASOFTWARE.Text & "\Software\inicio.exe", True, "", "", "", "", "", RUTASOFTWARE.Text & "\Software\")
+                        CREATE_DESKTOP_SHORTCUT()
                     End If
                 End If
             End If
@@ -523,7 +523,7 @@ Optional ByVal strWorkingDirectory_ As String = "")
         End With
     End Sub
     Public Sub CREATE_DESKTOP_SHORTCUT()
-
+        accesodirecto("Fructus Caja Registradora", RUTASOFTWARE.Text & "\Software\inicio.exe", True, "", "", "", "", "", RUTASOFTWARE.Text & "\Software\")
     End Sub
 
     ''' <summary>
