@@ -5,13 +5,13 @@
 Public Class InstaladorTests
     Implements IDisposable
 
+    Private Const CierreDeSesion As String = "Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?"
     Private ReadOnly Programa As String = Path.Combine(CarpetaInstalacion, "Software", "inicio.exe")
     Private ReadOnly AccesoEscritorio As String = Path.Combine(Escritorio, "Fructus Caja Registradora.lnk")
     Private ReadOnly WebEscritorio As String = Path.Combine(Escritorio, "VelneDex en Internet.url")
 
     Public Sub New()
         Limpiar()
-        Directory.CreateDirectory(Escritorio)
         Directory.CreateDirectory(Path.Combine(Base, "Soft", "Software"))
         Directory.CreateDirectory(Path.Combine(Base, "Soft", "Manuales"))
         Directory.CreateDirectory(Path.Combine(Base, "REG"))
@@ -122,7 +122,7 @@ Public Class InstaladorTests
             HastaInstalar(ventana)
             Marcar(ventana, "df", False)
             Pulsar(ventana, "CanceFinal")
-            Assert.Equal({"Proceso realizado Correctamente.", "Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?"}, respuestas.Textos)
+            Assert.Equal({"Proceso realizado Correctamente.", CierreDeSesion}, respuestas.Textos)
             Assert.True(File.Exists(Path.Combine(MenuInicio, "Fructus Caja Registradora.lnk")))
             Assert.False(File.Exists(Path.Combine(MenuInicio, "Manuales y Documentación.lnk")))
             Assert.False(File.Exists(Path.Combine(DatosSustitutos, "msiexec.log")))
@@ -137,7 +137,7 @@ Public Class InstaladorTests
         Using respuestas As New Respuestas(), ventana As New INSTALADOR.Instalador()
             ventana.Show()
             HastaInstalar(ventana)
-            Assert.Equal({"Ha ocurrido un error durante la instalación.", "Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?"}, respuestas.Textos)
+            Assert.Equal({"Ha ocurrido un error durante la instalación.", CierreDeSesion}, respuestas.Textos)
             Assert.True(ventana.IsDisposed)
         End Using
     End Sub
@@ -158,7 +158,7 @@ Public Class InstaladorTests
             Assert.True(File.Exists(Path.Combine(MenuInicio, "VelneDex en Internet.url")))
             ImportadosLosTresREG()
             Pulsar(ventana, "CanceFinal")
-            Assert.Equal({"Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?"}, respuestas.Textos)
+            Assert.Equal({CierreDeSesion}, respuestas.Textos)
             Assert.True(File.Exists(AccesoEscritorio))
         End Using
     End Sub
@@ -179,7 +179,7 @@ Public Class InstaladorTests
             Assert.Equal(100, Buscar(Of ProgressBar)(ventana, "progreso1").Value)
             Assert.True(Visible(ventana, "paso6"))
             Pulsar(ventana, "CanceFinal")
-            Assert.Equal({"Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?"}, respuestas.Textos)
+            Assert.Equal({CierreDeSesion}, respuestas.Textos)
         End Using
         Assert.False(Directory.Exists(CarpetaInstalacion))
         Assert.False(Directory.Exists(MenuInicio))

@@ -11,6 +11,20 @@ Public Class MensajeTests
         Return Consultar("ServidorConnectionString", "SELECT COUNT(*) FROM TEMPORAL")(0)
     End Function
 
+    ''' <summary>
+    ''' Types the licence into serie of a Mensaje opened as the program opens it and clicks
+    ''' Aceptar; answers the message boxes, checks that the window closed and returns their texts.
+    ''' </summary>
+    Private Shared Function Aceptar(ByVal licencia As String) As List(Of String)
+        Using respuestas As New Respuestas(), ventana As New Mensaje()
+            ventana.Show()
+            Buscar(Of TextBox)(ventana, "serie").Text = licencia
+            Buscar(Of Button)(ventana, "Button4").PerformClick()
+            Assert.True(ventana.IsDisposed)
+            Return respuestas.Textos
+        End Using
+    End Function
+
     <Fact>
     Public Sub Sube_a_la_esquina_con_la_fila_de_ISIUX_en_A_B_y_C()
         Dim fila = FilaISIUX()
@@ -26,13 +40,7 @@ Public Class MensajeTests
     <Fact>
     Public Sub Una_licencia_tecleada_no_es_valida_y_nada_cambia()
         Dim fila = FilaISIUX(), filas = FilasTEMPORAL()
-        Using respuestas As New Respuestas(), ventana As New Mensaje()
-            ventana.Show()
-            Buscar(Of TextBox)(ventana, "serie").Text = "ABC-123"
-            Buscar(Of Button)(ventana, "Button4").PerformClick()
-            Assert.Equal({"Licencia NO Válida"}, respuestas.Textos)
-            Assert.True(ventana.IsDisposed)
-        End Using
+        Assert.Equal({"Licencia NO Válida"}, Aceptar("ABC-123"))
         Assert.Equal(fila, FilaISIUX())
         Assert.Equal(filas, FilasTEMPORAL())
     End Sub
@@ -46,13 +54,7 @@ Public Class MensajeTests
         Dim original = Ajustes()("ServidorConnectionString")
         Ajustes()("ServidorConnectionString") = "server=127.0.0.1;port=" & puerto & ";uid=licencias;pwd=licencias;database=LICENCIAS;SslMode=None"
         Try
-            Using respuestas As New Respuestas(), ventana As New Mensaje()
-                ventana.Show()
-                Buscar(Of TextBox)(ventana, "serie").Text = "ABC-123"
-                Buscar(Of Button)(ventana, "Button4").PerformClick()
-                Assert.Equal({"Verifique su conexión a Internet"}, respuestas.Textos)
-                Assert.True(ventana.IsDisposed)
-            End Using
+            Assert.Equal({"Verifique su conexión a Internet"}, Aceptar("ABC-123"))
         Finally
             Ajustes()("ServidorConnectionString") = original
         End Try

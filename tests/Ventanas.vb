@@ -66,6 +66,8 @@ Friend Module Ventanas
         If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Sustitutos & ":") Then
             Environment.SetEnvironmentVariable("PATH", Sustitutos & ":" & Environment.GetEnvironmentVariable("PATH"))
         End If
+        Directory.CreateDirectory(Escritorio)
+        Directory.CreateDirectory(DatosSustitutos)
         Dim velnedex = Path.GetDirectoryName(CarpetaInstalacion)
         If File.Exists(velnedex) Then File.Delete(velnedex)
         For Each carpeta In {velnedex, MenuInicio}
