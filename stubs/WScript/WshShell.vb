@@ -17,28 +17,28 @@ Public Class WshShell
 End Class
 
 ''' <summary>
-''' A shortcut at FullName. Save writes an .url as an [InternetShortcut] file and an .lnk as a
-''' small text file of its properties.
+''' A shortcut at the path given to CreateShortcut. Save writes an .url as an [InternetShortcut]
+''' file and an .lnk as a small text file of its properties.
 ''' </summary>
 Public Class WshShortcut
 
-    Public ReadOnly Property FullName As String
-    Public Property Arguments As String = ""
-    Public Property Description As String = ""
-    Public Property HotKey As String = ""
-    Public Property TargetPath As String = ""
-    Public Property WindowStyle As Integer = 1
-    Public Property WorkingDirectory As String = ""
+    Private ReadOnly Archivo As String
+    Public Property Arguments As String
+    Public Property Description As String
+    Public Property HotKey As String
+    Public Property TargetPath As String
+    Public Property WindowStyle As Integer
+    Public Property WorkingDirectory As String
 
     Public Sub New(ByVal ruta As String)
-        FullName = ruta
+        Archivo = ruta
     End Sub
 
     Public Sub Save()
-        If FullName.EndsWith(".url", StringComparison.OrdinalIgnoreCase) Then
-            File.WriteAllText(FullName, "[InternetShortcut]" & vbCrLf & "URL=" & TargetPath & vbCrLf)
+        If Archivo.EndsWith(".url", StringComparison.OrdinalIgnoreCase) Then
+            File.WriteAllText(Archivo, "[InternetShortcut]" & vbCrLf & "URL=" & TargetPath & vbCrLf)
         Else
-            File.WriteAllText(FullName, String.Join(vbCrLf, {
+            File.WriteAllText(Archivo, String.Join(vbCrLf, {
                 "TargetPath=" & TargetPath,
                 "Arguments=" & Arguments,
                 "WorkingDirectory=" & WorkingDirectory,
