@@ -58,12 +58,15 @@ Public Class InstaladorTests
     End Sub
 
     <Fact>
-    Public Sub Abre_con_licencia_txt_y_la_carpeta_de_instalacion()
-        Using ventana As New INSTALADOR.Instalador()
+    Public Sub Abre_con_licencia_txt_y_la_carpeta_de_instalacion_y_Cancelar_cierra_sin_cerrar_sesion()
+        Using respuestas As New Respuestas(), ventana As New INSTALADOR.Instalador()
             ventana.Show()
             Assert.True(Visible(ventana, "Paso1"))
             Assert.Equal(File.ReadAllText(Path.Combine(Base, "licencia.txt")).TrimEnd(), Buscar(Of RichTextBox)(ventana, "licencia").Text.TrimEnd())
             Assert.Equal(FileIO.SpecialDirectories.ProgramFiles & "\VelneDex\Registradora", Buscar(Of TextBox)(ventana, "RUTASOFTWARE").Text)
+            Pulsar(ventana, "CanceFinal")
+            Assert.True(ventana.IsDisposed)
+            Assert.Empty(respuestas.Textos)
         End Using
     End Sub
 
@@ -91,7 +94,10 @@ Public Class InstaladorTests
     Public Sub Instala_el_paquete_los_accesos_los_runtimes_y_los_REG_y_al_cerrar_el_escritorio()
         Using respuestas As New Respuestas(), ventana As New INSTALADOR.Instalador()
             ventana.Show()
+            ' The window's close button, pressed as the install starts, does not close it.
+            AddHandler Buscar(Of Button)(ventana, "CanceFinal").EnabledChanged, Sub(boton, e) If Not CType(boton, Button).Enabled Then ventana.Close()
             HastaInstalar(ventana)
+            Assert.False(ventana.IsDisposed)
             Assert.Equal({"Proceso realizado Correctamente."}, respuestas.Textos)
             Assert.Equal(100, Buscar(Of ProgressBar)(ventana, "PROGRESO").Value)
             Assert.True(Visible(ventana, "paso6"))
@@ -137,7 +143,7 @@ Public Class InstaladorTests
         Using respuestas As New Respuestas(), ventana As New INSTALADOR.Instalador()
             ventana.Show()
             HastaInstalar(ventana)
-            Assert.Equal({"Ha ocurrido un error durante la instalación.", CierreDeSesion}, respuestas.Textos)
+            Assert.Equal({"Ha ocurrido un error durante la instalación."}, respuestas.Textos)
             Assert.True(ventana.IsDisposed)
         End Using
     End Sub

@@ -43,7 +43,8 @@ Public Class Instalador
 
         End If
         My.Application.DoEvents()
-        If MsgBox("Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?", MsgBoxStyle.YesNo, "Atención") = MsgBoxResult.Yes Then
+        ' Log-off is offered only when the window really closes after a completed run.
+        If e.Cancel = False AndAlso (PROGRESO.Value = 100 Or progreso1.Value = 100) AndAlso MsgBox("Debe cerrar sesión para Finalizar. ¿Desea cerrar Ahora?", MsgBoxStyle.YesNo, "Atención") = MsgBoxResult.Yes Then
             ' shutdown -l logs off the current user session.
             Call Shell("shutdown -l", AppWinStyle.MinimizedFocus)
         End If
@@ -143,12 +144,12 @@ Public Class Instalador
             My.Computer.FileSystem.CreateDirectory(RUTASOFTWARE.Text)
                 My.Application.DoEvents()
                 Try
-                    ' Overwrite is True, so existing files are replaced. A failed copy is ignored
-                    ' and installation goes on.
+                    ' Overwrite is True, so existing files are replaced. A failed copy is rethrown
+                    ' to the outer handler, which reports the error and closes.
                     My.Computer.FileSystem.CopyDirectory(AppDomain.CurrentDomain.BaseDirectory & "Soft", RUTASOFTWARE.Text, True)
                     My.Application.DoEvents()
                 Catch ex As Exception
-
+                    Throw
                 End Try
                 Try
                     ' SetAttr replaces all attributes with Archive alone. This clears ReadOnly,
@@ -179,7 +180,7 @@ Public Class Instalador
                 End Try
                 My.Application.DoEvents()
                 Try
-                    Shell("REGEDIT /S  " + AppDomain.CurrentDomain.BaseDirectory + "SoftGPL\RegistroImpresora.REG", 0, False, -1)
+                    Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "SoftGPL\RegistroImpresora.REG" + Chr(34), 0, False, -1)
                 Catch ex As Exception
 
                 End Try
@@ -230,17 +231,17 @@ Public Class Instalador
     ''' </summary>
     Private Sub LLAMAREGISTROSOFFICEMACROS()
         Try
-            Shell("REGEDIT /S  " + AppDomain.CurrentDomain.BaseDirectory + "REG\office2003.REG", 0, False, -1)
+            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2003.REG" + Chr(34), 0, False, -1)
         Catch ex As Exception
 
         End Try
         Try
-            Shell("REGEDIT /S  " + AppDomain.CurrentDomain.BaseDirectory + "REG\office2007.REG", 0, False, -1)
+            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2007.REG" + Chr(34), 0, False, -1)
         Catch ex As Exception
 
         End Try
         Try
-            Shell("REGEDIT /S  " + AppDomain.CurrentDomain.BaseDirectory + "REG\office2010.REG", 0, False, -1)
+            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2010.REG" + Chr(34), 0, False, -1)
         Catch ex As Exception
 
         End Try
