@@ -3,12 +3,6 @@ Public Class Mensaje
     Dim alto As Integer = 40 'Altura
     Dim x_notificacion As Integer = 5 'Distancia de los bordes
     Dim sql As String
-    Dim id_estacion As String = ""
-    Dim id_exist As String = ""
-    Dim ul As String = ""
-    Dim us As String = ""
-    Dim cus As Object = False
-    Dim msgboxbool As Boolean = False
 
 
     Private Sub Mensaje_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
@@ -138,7 +132,6 @@ Public Class Mensaje
             Me.Visible = True
             TopMost = True
             MoverArriba()
-            msgboxbool = True
         Catch ex As Exception
 
         End Try
@@ -157,17 +150,13 @@ Public Class Mensaje
         End Try
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Servidor()
-    End Sub
-
     Private Sub serie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles serie.Click
         If serie.Text = "INTRODUCE LICENCIA" Then
             serie.Text = ""
         End If
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Servidor()
     End Sub
 
