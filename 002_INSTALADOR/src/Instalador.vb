@@ -5,10 +5,9 @@ Imports System.Security
 Public Class Instalador
 
     Private REPARAELIMINA As Boolean = False
-    Private PASOREPARAR As Boolean = False
     Private HAINICIADO As Boolean = False
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Instalador_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         My.Application.DoEvents()
         licencia.Text = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "licencia.txt")
         MaximizeBox = False
@@ -114,8 +113,6 @@ Public Class Instalador
     ''' </summary>
     Private Sub PROCESOINSTALL()
         HAINICIADO = True
-        Dim SYSTEMFOLDER As String
-        SYSTEMFOLDER = System.Environment.GetFolderPath(Environment.SpecialFolder.System).ToUpper
         ' Cancel stays disabled until the final page re-enables it as "Finalizar".
         CanceFinal.Enabled = False
         Try
@@ -125,15 +122,12 @@ Public Class Instalador
             My.Application.DoEvents()
             If chkruntime.Checked = True Then
                 Try
-                    Dim instaladoreixport As Process
-                    Dim instaladoreixport1 As Integer
-                    instaladoreixport1 = -1
+                    Dim instaladorx86 As Process
                     ' The x86 package is awaited before the x64 one starts, because Windows
                     ' Installer runs only one installation at a time. If the x86 launch throws,
                     ' the x64 package is skipped as well.
-                    instaladoreixport = Process.Start("msiexec", " /i " & Chr(34) & AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\x86.msi" & Chr(34) & " /quiet")
-                    instaladoreixport1 = instaladoreixport.Id
-                    instaladoreixport.WaitForExit()
+                    instaladorx86 = Process.Start("msiexec", " /i " & Chr(34) & AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\x86.msi" & Chr(34) & " /quiet")
+                    instaladorx86.WaitForExit()
                     Try
                         Process.Start("msiexec", " /i " & Chr(34) & AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\x64.msi" & Chr(34) & " /quiet")
                     Catch ex As Exception
@@ -253,8 +247,6 @@ Public Class Instalador
     ''' </summary>
     Private Sub PROCESOELIMINAR()
         HAINICIADO = True
-        Dim SYSTEMFOLDER As String
-        SYSTEMFOLDER = System.Environment.GetFolderPath(Environment.SpecialFolder.System).ToUpper
         CanceFinal.Enabled = False
         Try
             Atras.Visible = False
@@ -332,10 +324,7 @@ Public Class Instalador
     ''' again.
     ''' </summary>
     Private Sub PROCESOREPARAR()
-        PASOREPARAR = True
         HAINICIADO = True
-        Dim SYSTEMFOLDER As String
-        SYSTEMFOLDER = System.Environment.GetFolderPath(Environment.SpecialFolder.System).ToUpper
         CanceFinal.Enabled = False
 
         Try
