@@ -168,13 +168,13 @@ Public Class Instalador
                 Try
                     ' Shell with Wait False returns at once, so the PDF printer setup, the
                     ' registry import below and the PDF viewer setup can all run at the same time.
-                    Shell(AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\PDFCreator-1_2_0_setup.exe /LOADINF=PDFCreator-1_2_0.inf /VERYSILENT ", 0, False, -1)
+                    Shell(AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\PDFCreator-1_2_0_setup.exe /LOADINF=PDFCreator-1_2_0.inf /VERYSILENT ", AppWinStyle.Hide, False, -1)
                 Catch ex As Exception
 
                 End Try
                 My.Application.DoEvents()
                 Try
-                    Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "SoftGPL\RegistroImpresora.REG" + Chr(34), 0, False, -1)
+                    Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "SoftGPL\RegistroImpresora.REG" + Chr(34), AppWinStyle.Hide, False, -1)
                 Catch ex As Exception
 
                 End Try
@@ -182,7 +182,7 @@ Public Class Instalador
             End If
             If chksumatra.Checked = True Then
                 Try
-                    Shell(AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\sumatra-pdf.exe /S", 0, False, -1)
+                    Shell(AppDomain.CurrentDomain.BaseDirectory & "SoftGPL\sumatra-pdf.exe /S", AppWinStyle.Hide, False, -1)
                     My.Application.DoEvents()
                 Catch ex As Exception
 
@@ -225,17 +225,17 @@ Public Class Instalador
     ''' </summary>
     Private Sub LLAMAREGISTROSOFFICEMACROS()
         Try
-            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2003.REG" + Chr(34), 0, False, -1)
+            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2003.REG" + Chr(34), AppWinStyle.Hide, False, -1)
         Catch ex As Exception
 
         End Try
         Try
-            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2007.REG" + Chr(34), 0, False, -1)
+            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2007.REG" + Chr(34), AppWinStyle.Hide, False, -1)
         Catch ex As Exception
 
         End Try
         Try
-            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2010.REG" + Chr(34), 0, False, -1)
+            Shell("REGEDIT /S  " + Chr(34) + AppDomain.CurrentDomain.BaseDirectory + "REG\office2010.REG" + Chr(34), AppWinStyle.Hide, False, -1)
         Catch ex As Exception
 
         End Try
@@ -280,14 +280,14 @@ Public Class Instalador
             Try
                 ' Both uninstallers run whether or not the components were chosen at install time.
                 ' A missing uninstaller makes Shell throw, and the exception is caught.
-                Shell(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\PDFcreator\unins000.exe /verysilent", 0, False, -1)
+                Shell(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\PDFcreator\unins000.exe /verysilent", AppWinStyle.Hide, False, -1)
                 My.Application.DoEvents()
             Catch ex As Exception
 
             End Try
             My.Application.DoEvents()
             Try
-                Shell(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\SumatraPDF\Uninstall.exe /S", 0, False, -1)
+                Shell(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\SumatraPDF\Uninstall.exe /S", AppWinStyle.Hide, False, -1)
                 My.Application.DoEvents()
             Catch ex As Exception
 
