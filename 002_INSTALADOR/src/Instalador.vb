@@ -155,14 +155,14 @@ Public Class Instalador
                 Catch ex As Exception
 
                 End Try
-                ' The Start Menu subfolder must exist before accesodirecto1 saves shortcuts into
+                ' The Start Menu subfolder must exist before accesodirectomenu saves shortcuts into
                 ' it.
                 My.Computer.FileSystem.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.StartMenu) & "\Fructus Caja Registradora")
-            ' With True, accesodirecto1 writes to the Start Menu folder. The desktop shortcut is
+            ' With True, accesodirectomenu writes to the Start Menu folder. The desktop shortcut is
             ' made only in the Closing handler, and only if df is checked.
-            accesodirecto1("Fructus Caja Registradora", RUTASOFTWARE.Text & "\Software\inicio.exe", True, "", "", "", "", "", RUTASOFTWARE.Text & "\Software\")
-            If chkmanual.Checked = True Then accesodirecto1("Manuales y Documentación", RUTASOFTWARE.Text & "\Manuales", True, "", "", "", "", "")
-            accesoweb1("VelneDex en Internet", "www.velnedex.example", True, "", "", "", "", "", "")
+            accesodirectomenu("Fructus Caja Registradora", RUTASOFTWARE.Text & "\Software\inicio.exe", True, "", "", "", "", "", RUTASOFTWARE.Text & "\Software\")
+            If chkmanual.Checked = True Then accesodirectomenu("Manuales y Documentación", RUTASOFTWARE.Text & "\Manuales", True, "", "", "", "", "")
+            accesowebmenu("VelneDex en Internet", "www.velnedex.example", True, "", "", "", "", "", "")
             PROGRESO.Value = 75
             If chkcreator.Checked = True Then
                 Try
@@ -347,9 +347,9 @@ Public Class Instalador
 
             End Try
             My.Computer.FileSystem.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.StartMenu) & "\Fructus Caja Registradora")
-            accesodirecto1("Fructus Caja Registradora", RUTASOFTWARE.Text & "\Software\inicio.exe", True, "", "", "", "", "", RUTASOFTWARE.Text & "\Software\")
-            If chkmanual.Checked = True Then accesodirecto1("Manuales y Documentación", RUTASOFTWARE.Text & "\Manuales", True, "", "", "", "", "")
-            accesoweb1("VelneDex en Internet", "www.velnedex.example", True, "", "", "", "", "", "")
+            accesodirectomenu("Fructus Caja Registradora", RUTASOFTWARE.Text & "\Software\inicio.exe", True, "", "", "", "", "", RUTASOFTWARE.Text & "\Software\")
+            If chkmanual.Checked = True Then accesodirectomenu("Manuales y Documentación", RUTASOFTWARE.Text & "\Manuales", True, "", "", "", "", "")
+            accesowebmenu("VelneDex en Internet", "www.velnedex.example", True, "", "", "", "", "", "")
             My.Application.DoEvents()
             Call LLAMAREGISTROSOFFICEMACROS()
             My.Application.DoEvents()
@@ -453,15 +453,15 @@ Public Class Instalador
     ''' Same as accesodirecto, but with True the shortcut goes into the program's Start Menu folder
     ''' instead of the desktop.
     ''' </summary>
-    Private Sub accesodirecto1(strLinkName_ As String, strTargetPath_ As String, ByVal blnDesktop_ As Boolean, Optional ByVal strPath_ As String = "", _
+    Private Sub accesodirectomenu(strLinkName_ As String, strTargetPath_ As String, ByVal blnMenuInicio_ As Boolean, Optional ByVal strPath_ As String = "", _
     Optional ByVal strArguments_ As String = "",
     Optional ByVal strDescription_ As String = "",
     Optional ByVal strHotKey_ As String = "",
     Optional ByVal strIconLocation_ As String = "",
     Optional ByVal strWorkingDirectory_ As String = "")
 
-        ''blnDesktop_ = False <--- Crear acceso directo en carpeta especificada
-        ''blnDesktop_ = True <--- Crear acceso directo en el Menú Inicio
+        ''blnMenuInicio_ = False <--- Crear acceso directo en carpeta especificada
+        ''blnMenuInicio_ = True <--- Crear acceso directo en el Menú Inicio
         ''strLinkName_ <--- Valor obligatorio (Nombre del vinculo o acceso directo)
         ''strTargetPath_ <--- Valor Obligatorio (Objetivo accedido)
         ''Valores Opcionales
@@ -471,7 +471,7 @@ Public Class Instalador
 
         Dim objLink As Object
         Dim objShell As Object = CreateObject("WScript.shell")
-        If blnDesktop_ Then
+        If blnMenuInicio_ Then
             objLink = objShell.CreateShortcut(System.Environment.GetFolderPath(System.Environment.SpecialFolder.StartMenu) & "\Fructus Caja Registradora\" & strLinkName_ & ".lnk")
         Else
             objLink = objShell.CreateShortcut(strPath_ & "\" & strLinkName_ & ".lnk")
@@ -519,15 +519,15 @@ Optional ByVal strWorkingDirectory_ As String = "")
     ''' <summary>
     ''' With True the .url goes into the program's Start Menu folder, which must already exist.
     ''' </summary>
-    Private Sub accesoweb1(strLinkName_ As String, strTargetPath_ As String, ByVal blnDesktop_ As Boolean, Optional ByVal strPath_ As String = "", _
+    Private Sub accesowebmenu(strLinkName_ As String, strTargetPath_ As String, ByVal blnMenuInicio_ As Boolean, Optional ByVal strPath_ As String = "", _
     Optional ByVal strArguments_ As String = "",
     Optional ByVal strDescription_ As String = "",
     Optional ByVal strHotKey_ As String = "",
     Optional ByVal strIconLocation_ As String = "",
     Optional ByVal strWorkingDirectory_ As String = "")
 
-        ''blnDesktop_ = False <--- Crear acceso directo en carpeta especificada
-        ''blnDesktop_ = True <--- Crear acceso directo en el Menú Inicio
+        ''blnMenuInicio_ = False <--- Crear acceso directo en carpeta especificada
+        ''blnMenuInicio_ = True <--- Crear acceso directo en el Menú Inicio
         ''strLinkName_ <--- Valor obligatorio (Nombre del vinculo o acceso directo)
         ''strTargetPath_ <--- Valor Obligatorio (Objetivo accedido)
         ''Valores Opcionales
@@ -536,7 +536,7 @@ Optional ByVal strWorkingDirectory_ As String = "")
 
         Dim objLink As Object
         Dim objShell As Object = CreateObject("WScript.shell")
-        If blnDesktop_ Then
+        If blnMenuInicio_ Then
             objLink = objShell.CreateShortcut(System.Environment.GetFolderPath(System.Environment.SpecialFolder.StartMenu) & "\Fructus Caja Registradora\" & strLinkName_ & ".url")
         Else
             objLink = objShell.CreateShortcut(strPath_ & "\" & strLinkName_ & ".url")
